@@ -1,0 +1,29 @@
+Imports IST.DataHash
+
+Public Class classLoginMD5
+    Dim MD5 As New IST.DataHash.MD5
+    Private strLoginName As String = "user"
+    Private strPassword = MD5.Encrypt("pass")
+
+    Public Function Encrypt(ByVal value As String)
+
+        Dim encrypted = MD5.Encrypt(value)
+        Return encrypted
+
+    End Function
+
+    Public Function Verify(ByVal strTestLoginName As String, ByVal strTestPassword As String) As Boolean
+
+        If MD5.Verify(strTestPassword, CStr(strPassword)) Then
+            If strTestLoginName = strLoginName Then
+                Return True
+            Else
+                Return False
+            End If
+        Else
+            Return False
+        End If
+
+    End Function
+
+End Class
