@@ -35,8 +35,8 @@ Public Class frmLogin
 
         If strAccountValidationString <> "" Then
             MessageBox.Show(strAccountValidationString)
-        ElseIf objDatabase.fcnCreateNewUser(txtNewUsername.Text, objDatabase.fcnEncrypt(txtNewPassword.Text), txtFirstName.Text, txtLastName.Text) = 2 Then
             'Only the hash of the password is stored
+        ElseIf objDatabase.fcnCreateNewUser(txtNewUsername.Text, objDatabase.fcnEncrypt(txtNewPassword.Text), txtFirstName.Text, txtLastName.Text) = 2 Then
             MessageBox.Show("That user name is already taken, please choose another.", "Error")
         End If
     End Sub
