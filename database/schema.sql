@@ -47,12 +47,12 @@ CREATE OR REPLACE PROCEDURE StoredProcedureGetUserInfo(IN username VARCHAR(50))
 CREATE OR REPLACE PROCEDURE StoredProcedureSubmitArticles(IN title VARCHAR(100), IN url VARCHAR(255), IN description VARCHAR(90), IN category VARCHAR(50))
     INSERT INTO tblArticles (artTitle, artURL, artDescription, artCategory, artVotes, artDate) VALUES (title, url, description, category, 0, NOW());
 
--- Both set the vote count of the article with that title.
+-- Both add the votes (+1 or -1) to the count of the article with that title.
 CREATE OR REPLACE PROCEDURE StoredProcedureUpdateNewArticleCount(IN votes INT, IN articleName VARCHAR(100))
-    UPDATE tblArticles SET artVotes = votes WHERE artTitle = articleName;
+    UPDATE tblArticles SET artVotes = artVotes + votes WHERE artTitle = articleName;
 
 CREATE OR REPLACE PROCEDURE StoredProcedureUpdateTopArticleCount(IN votes INT, IN articleName VARCHAR(100))
-    UPDATE tblArticles SET artVotes = votes WHERE artTitle = articleName;
+    UPDATE tblArticles SET artVotes = artVotes + votes WHERE artTitle = articleName;
 
 -- The three newest, newest first.
 CREATE OR REPLACE PROCEDURE StoredProcedureLoadNewArticles()

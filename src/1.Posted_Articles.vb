@@ -113,10 +113,10 @@ Public Class frmArticles
 #Region "New Articles Voting Buttons"
 
     Private Sub btnLikeNewArticle1_Click(sender As System.Object, e As System.EventArgs) Handles btnLikeNewArticle1.Click
-        ' The new count comes from the number on screen, not from the database. A label showing 5
-        ' sends 6 for a like and 4 for a dislike. The article is picked out by the title shown in
-        ' its link label. CInt throws if the label text is not a number.
-        objDatabase.fcnUpdateNewArticleCount(CInt(lblVotesNewArticle1.Text) + 1, linklblNewArticle1.Text)
+        ' A like sends +1 and a dislike -1, which the database adds to the stored count, so votes
+        ' cast since this window loaded are kept. The article is picked out by the title shown in
+        ' its link label.
+        objDatabase.fcnUpdateNewArticleCount(+1, linklblNewArticle1.Text)
         ' Both lists reload because a vote can move an article into or out of the top three, and
         ' the same article can show on both tabs.
         fcnReloadTopArticlesLabels()
@@ -124,31 +124,31 @@ Public Class frmArticles
     End Sub
 
     Private Sub btnDislikeNewArticle1_Click(sender As System.Object, e As System.EventArgs) Handles btnDislikeNewArticle1.Click
-        objDatabase.fcnUpdateNewArticleCount(CInt(lblVotesNewArticle1.Text) - 1, linklblNewArticle1.Text)
+        objDatabase.fcnUpdateNewArticleCount(-1, linklblNewArticle1.Text)
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnLikeNewArticle2_Click(sender As System.Object, e As System.EventArgs) Handles btnLikeNewArticle2.Click
-        objDatabase.fcnUpdateNewArticleCount(CInt(lblVotesNewArticle2.Text) + 1, linklblNewArticle2.Text)
+        objDatabase.fcnUpdateNewArticleCount(+1, linklblNewArticle2.Text)
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnDislikeNewArticle2_Click(sender As System.Object, e As System.EventArgs) Handles btnDislikeNewArticle2.Click
-        objDatabase.fcnUpdateNewArticleCount(CInt(lblVotesNewArticle2.Text) - 1, linklblNewArticle2.Text)
+        objDatabase.fcnUpdateNewArticleCount(-1, linklblNewArticle2.Text)
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnLikeNewArticle3_Click(sender As System.Object, e As System.EventArgs) Handles btnLikeNewArticle3.Click
-        objDatabase.fcnUpdateNewArticleCount(CInt(lblVotesNewArticle3.Text) + 1, linklblNewArticle3.Text)
+        objDatabase.fcnUpdateNewArticleCount(+1, linklblNewArticle3.Text)
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnDislikeNewArticle3_Click(sender As System.Object, e As System.EventArgs) Handles btnDislikeNewArticle3.Click
-        objDatabase.fcnUpdateNewArticleCount(CInt(lblVotesNewArticle3.Text) - 1, linklblNewArticle3.Text)
+        objDatabase.fcnUpdateNewArticleCount(-1, linklblNewArticle3.Text)
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
@@ -166,7 +166,7 @@ Public Class frmArticles
         Else
 
             'Use regular expression to ensure user is entering valid hyperlink
-            Dim myRegexString As String = "^http\://[a-zA-Z0-9\-\.]+\.[a-zA-Z]{2,3}(/\S*)?$"
+            Dim myRegexString As String = "^https?\://[a-zA-Z0-9\-\.]+\.[a-zA-Z]{2,}(\:[0-9]+)?(/\S*)?$"
             If System.Text.RegularExpressions.Regex.IsMatch(txtURL.Text, myRegexString) = False Then
                 strArticleValidationString &= "Please type a Valid URL, Example: http://www.google.com/" & vbNewLine
             End If
@@ -227,44 +227,44 @@ Public Class frmArticles
 #Region "Voting Buttons"
     Private Sub btnLikeTopArticle1_Click(sender As System.Object, e As System.EventArgs) Handles btnLikeTopArticle1.Click
         ' Top-tab votes go through fcnUpdateTopArticleCount and new-tab votes through
-        ' fcnUpdateNewArticleCount. The count rule is the same for both: the shown number plus or
+        ' fcnUpdateNewArticleCount. The count rule is the same for both: the stored count plus or
         ' minus one.
-        objDatabase.fcnUpdateTopArticleCount(CInt(lblVotesTopArticle1.Text) + 1, linklblTopArticle1.Text)
+        objDatabase.fcnUpdateTopArticleCount(+1, linklblTopArticle1.Text)
         'Reload Top Articles and New Articles tab
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnDislikeTopArticle1_Click(sender As System.Object, e As System.EventArgs) Handles btnDislikeTopArticle1.Click
-        objDatabase.fcnUpdateTopArticleCount(CInt(lblVotesTopArticle1.Text) - 1, linklblTopArticle1.Text)
+        objDatabase.fcnUpdateTopArticleCount(-1, linklblTopArticle1.Text)
         'Reload Top Articles and New Articles tab
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnLikeTopArticle2_Click(sender As System.Object, e As System.EventArgs) Handles btnLikeTopArticle2.Click
-        objDatabase.fcnUpdateTopArticleCount(CInt(lblVotesTopArticle2.Text) + 1, linklblTopArticle2.Text)
+        objDatabase.fcnUpdateTopArticleCount(+1, linklblTopArticle2.Text)
         'Reload Top Articles and New Articles tab
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnDislikeTopArticle2_Click(sender As System.Object, e As System.EventArgs) Handles btnDislikeTopArticle2.Click
-        objDatabase.fcnUpdateTopArticleCount(CInt(lblVotesTopArticle2.Text) - 1, linklblTopArticle2.Text)
+        objDatabase.fcnUpdateTopArticleCount(-1, linklblTopArticle2.Text)
         'Reload Top Articles and New Articles tab
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnLikeTopArticle3_Click(sender As System.Object, e As System.EventArgs) Handles btnLikeTopArticle3.Click
-        objDatabase.fcnUpdateTopArticleCount(CInt(lblVotesTopArticle3.Text) + 1, linklblTopArticle3.Text)
+        objDatabase.fcnUpdateTopArticleCount(+1, linklblTopArticle3.Text)
         'Reload Top Articles and New Articles tab
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()
     End Sub
 
     Private Sub btnDislikeTopArticle3_Click(sender As System.Object, e As System.EventArgs) Handles btnDislikeTopArticle3.Click
-        objDatabase.fcnUpdateTopArticleCount(CInt(lblVotesTopArticle3.Text) - 1, linklblTopArticle3.Text)
+        objDatabase.fcnUpdateTopArticleCount(-1, linklblTopArticle3.Text)
         'Reload Top Articles and New Articles tab
         fcnReloadTopArticlesLabels()
         fcnReloadNewArticlesLabels()

@@ -2,8 +2,8 @@ Imports IST.DataHash
 
 Public Class classLoginMD5
     Dim MD5 As New IST.DataHash.MD5
-    Private strLoginName As String = "user"
-    Private strPassword = MD5.Encrypt("pass")
+    Private strLoginName As String = My.Settings.LoginName
+    Private strPassword = My.Settings.LoginPasswordHash
 
     Public Function Encrypt(ByVal value As String)
 

@@ -50,7 +50,7 @@ Public Class clsDatabase
             myReader = commandCheckUsername.ExecuteReader
             'Looks for a username match in the table just like a search function. If it has it will inform the user and return 2 (Username taken). Basically acts like a query search while it reads the table.
             Do While myReader.Read
-                If myReader.GetValue(myReader.GetOrdinal("userUsername")) = strUsername Then
+                If StrComp(myReader.GetValue(myReader.GetOrdinal("userUsername")), strUsername, CompareMethod.Text) = 0 Then
                     connection.Close()
                     Return 2
                 End If
@@ -61,6 +61,7 @@ Public Class clsDatabase
                 myReader = commandAddUser.ExecuteReader
                 connection.Close()
                 MessageBox.Show("You have successfully created a new user", "Success!")
+                Return True
             End With
 
             'The actual end of it all. If everything else has passed it will talk to database and insert the new user.
@@ -75,9 +76,9 @@ Public Class clsDatabase
 
 
     Public Function fcnVerifyCredentials(ByVal strUsername, ByVal strPassword)
+        Dim connection As New MySqlConnection
         Try
             Dim MD5 As New IST.DataHash.MD5
-            Dim connection As New MySqlConnection
             connection.ConnectionString = My.Settings.DBConnection
             Dim command As New MySqlCommand
             Dim myReader As MySqlDataReader
@@ -109,9 +110,9 @@ Public Class clsDatabase
     End Function
 
     Public Function fcnGetUserInfo(ByVal strUsername, ByVal strPassword)
+        Dim connection As New MySqlConnection
         Try
             Dim MD5 As New IST.DataHash.MD5
-            Dim connection As New MySqlConnection
             connection.ConnectionString = My.Settings.DBConnection
             Dim command As New MySqlCommand
             Dim myReader As MySqlDataReader
@@ -149,8 +150,8 @@ Public Class clsDatabase
 
     Function fcnSubmitArticles(ByRef strNewArticleTitleName As String, ByRef strURL As String, ByRef strDescriptionForNewArticle As String, ByRef strCategory As String)
 
+        Dim connection As New MySqlConnection(MyConnection)
         Try
-            Dim connection As New MySqlConnection(MyConnection)
             Dim command As New MySqlCommand
             connection.Open()
             command.Connection = connection
@@ -164,14 +165,15 @@ Public Class clsDatabase
             connection.Close()
             Return MessageBox.Show("Congrats, Thank you for the new article.")
         Catch ex As MySqlException
+            connection.Close()
             Return 0
         End Try
 
     End Function
 
     Function fcnUpdateNewArticleCount(ByVal intVotes As Integer, ByVal strArticleName As String)
+        Dim connection As New MySqlConnection
         Try
-            Dim connection As New MySqlConnection
             connection.ConnectionString = My.Settings.DBConnection
             Dim command As New MySqlCommand
             'No need for a loop or it will record X amount of votes
@@ -195,8 +197,8 @@ Public Class clsDatabase
     End Function
 
     Function fcnUpdateTopArticleCount(ByVal intVotes As Integer, ByVal strArticleName As String)
+        Dim connection As New MySqlConnection
         Try
-            Dim connection As New MySqlConnection
             connection.ConnectionString = My.Settings.DBConnection
             Dim command As New MySqlCommand
             'No need for a loop or it will record X amount of votes
@@ -220,8 +222,8 @@ Public Class clsDatabase
     End Function
 
     Function fcnLoadNewArticles()
+        Dim connection As New MySqlConnection
         Try
-            Dim connection As New MySqlConnection
             connection.ConnectionString = My.Settings.DBConnection
             Dim command As New MySqlCommand
             Dim myReader As MySqlDataReader
@@ -275,8 +277,8 @@ Public Class clsDatabase
     End Function
 
     Function fcnLoadTopArticles()
+        Dim connection As New MySqlConnection
         Try
-            Dim connection As New MySqlConnection
             connection.ConnectionString = My.Settings.DBConnection
             Dim command As New MySqlCommand
             Dim myReader As MySqlDataReader
@@ -330,8 +332,8 @@ Public Class clsDatabase
     End Function
 
     Function fcnGetCategories(ByVal box As ComboBox)
+        Dim connection As New MySqlConnection
         Try
-            Dim connection As New MySqlConnection
             connection.ConnectionString = My.Settings.DBConnection
             Dim command As New MySqlCommand
             Dim myReader As MySqlDataReader

@@ -20,6 +20,24 @@ Namespace My
                 Return CType(Me("DBConnection"), String)
             End Get
         End Property
+
+        'The account of classLoginMD5: a user name and the MD5 hash of its password. Empty, so no
+        'account is built in; set both in Homework1.exe.config.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public ReadOnly Property LoginName() As String
+            Get
+                Return CType(Me("LoginName"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public ReadOnly Property LoginPasswordHash() As String
+            Get
+                Return CType(Me("LoginPasswordHash"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -77,14 +77,14 @@ Public Class ArticlesTests
     <Fact>
     Public Sub ValidArticleIsStoredAndShownFirstAmongTheNewest()
         Dim articles = OpenArticles()
-        Find(Of TextBox)(articles, "txtURL").Text = "http://www.example.com/news"
+        Find(Of TextBox)(articles, "txtURL").Text = "https://www.example.info:8443/news"
         Find(Of TextBox)(articles, "txtTitleForNewArticleSubmission").Text = "Epsilon"
         Find(Of RichTextBox)(articles, "txtDescriptionForNewArticle").Text = "Epsilon text"
         Find(Of ComboBox)(articles, "cboCategory").Text = "Religion"
 
         Assert.Equal({"Congrats, Thank you for the new article."}, Press(articles, "btnSubmitNewArticle"))
 
-        Assert.Equal(1L, Db("SELECT COUNT(*) FROM tblArticles WHERE artTitle = 'Epsilon' AND artURL = 'http://www.example.com/news' AND artDescription = 'Epsilon text' AND artCategory = 'Religion' AND artVotes = 0 AND artDate > NOW() - INTERVAL 1 MINUTE"))
+        Assert.Equal(1L, Db("SELECT COUNT(*) FROM tblArticles WHERE artTitle = 'Epsilon' AND artURL = 'https://www.example.info:8443/news' AND artDescription = 'Epsilon text' AND artCategory = 'Religion' AND artVotes = 0 AND artDate > NOW() - INTERVAL 1 MINUTE"))
         Assert.Equal("Epsilon", Slot(articles, "New", "Title", 1))
         Assert.Equal("Religion", Slot(articles, "New", "Category", 1))
         Assert.Equal("", Find(Of TextBox)(articles, "txtURL").Text)
@@ -128,6 +128,15 @@ Public Class ArticlesTests
                 Next
                 Assert.Equal(title, Slot(articles, tabs(0), "Title", i))
             Next
+        Next
+
+        'Votes cast elsewhere since the window last loaded are kept.
+        For Each tabName In {"Top", "New"}
+            Dim title = Slot(articles, tabName, "Title", 1)
+            Db("UPDATE tblArticles SET artVotes = artVotes + 20 WHERE artTitle = @p0", title)
+            Dim stored = Votes(title)
+            Press(articles, "btnDislike" & tabName & "Article1")
+            Assert.Equal(stored - 1, Votes(title))
         Next
     End Sub
 

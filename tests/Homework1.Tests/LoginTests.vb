@@ -54,6 +54,8 @@ Public Class LoginTests
         CreateAccount("Ada", "Lovelace", "ada", "engine")
 
         Assert.Contains("taken", CreateAccount("Ada", "Byron", "ada", "other").Single())
+        'The database matches user names in any case, so the check does too.
+        Assert.Contains("taken", CreateAccount("Ada", "Byron", "ADA", "other").Single())
         Assert.Equal(1L, Db("SELECT COUNT(*) FROM tblUsers WHERE userUsername = @p0", "ada"))
     End Sub
 

@@ -14,11 +14,17 @@ Public Class OlderClassesTests
     End Sub
 
     <Fact>
-    Public Sub LoginMD5AcceptsOnlyItsOwnUserAndPassword()
+    Public Sub LoginMD5AcceptsOnlyTheAccountOfItsSettings()
+        'No account is built in: the settings are empty until Homework1.exe.config sets them.
+        Assert.False(New Global.Homework1.classLoginMD5().Verify("user", "pass"))
+        Assert.False(New Global.Homework1.classLoginMD5().Verify("", ""))
+
+        Global.Homework1.My.MySettings.Default("LoginName") = "admin"
+        Global.Homework1.My.MySettings.Default("LoginPasswordHash") = "e6078b9b1aac915d11b9fd59791030bf" 'opensesame
         Dim login As New Global.Homework1.classLoginMD5
 
-        Assert.True(login.Verify("user", "pass"))
-        Assert.False(login.Verify("user", "Pass"))
-        Assert.False(login.Verify("admin", "pass"))
+        Assert.True(login.Verify("admin", "opensesame"))
+        Assert.False(login.Verify("admin", "Opensesame"))
+        Assert.False(login.Verify("user", "opensesame"))
     End Sub
 End Class
