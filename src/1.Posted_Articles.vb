@@ -76,8 +76,8 @@ Public Class frmArticles
     ''' </summary>
     Private Sub frmArticles_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'Display current user
-        lblFirstNameTopArticles.Text = objclsUser.fcnGetUserNameForCurrentUser
-        lblFirstNameNewArticles.Text = objclsUser.fcnGetUserNameForCurrentUser
+        lblFirstNameTopArticles.Text = objclsUser.fcnGetFullNameForCurrentUser
+        lblFirstNameNewArticles.Text = objclsUser.fcnGetFullNameForCurrentUser
 
         'Load Data for Articles
         fcnReloadNewArticlesLabels()

@@ -2,7 +2,7 @@ Public Class clsUser
 
     Public Shared strUserID, strUsername, strLoginFirstName, strLoginLastName As String
 
-    Function fcnGetUserNameForCurrentUser()
+    Function fcnGetFullNameForCurrentUser()
         Return strLoginFirstName & " " & strLoginLastName
     End Function
 

@@ -57,7 +57,7 @@ Public Class objSortArray : Implements IComparable
         Return String.Compare(Me.strNewArticleTitle, x.strNewArticleTitle)
     End Function
 
-    Private Class sortYearDescendingHelper : Implements IComparer
+    Private Class sortVotesDescendingHelper : Implements IComparer
         Public Function Compare(ByVal a As Object, ByVal b As Object) As Integer Implements System.Collections.IComparer.Compare
             Dim x As objSortArray = CType(a, objSortArray)
             Dim y As objSortArray = CType(b, objSortArray)
@@ -67,8 +67,8 @@ Public Class objSortArray : Implements IComparable
         End Function
     End Class
 
-    Public Shared Function sortYearDescending() As IComparer
-        Return New sortYearDescendingHelper()
+    Public Shared Function sortVotesDescending() As IComparer
+        Return New sortVotesDescendingHelper()
     End Function
 
 End Class

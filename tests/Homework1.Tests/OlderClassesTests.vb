@@ -9,7 +9,7 @@ Public Class OlderClassesTests
         Array.Sort(articles)
         Assert.Equal({"Alpha", "Beta", "Gamma"}, articles.Select(Function(a) a.Title))
 
-        Array.Sort(articles, Global.Homework1.objSortArray.sortYearDescending())
+        Array.Sort(articles, Global.Homework1.objSortArray.sortVotesDescending())
         Assert.Equal({9, 5, 1}, articles.Select(Function(a) a.TotalVotes))
     End Sub
 
