@@ -7,14 +7,13 @@ Public Class classLoginMD5
 
     Public Function Encrypt(ByVal value As String)
 
-        Dim encrypted = MD5.Encrypt(value)
-        Return encrypted
+        Return MD5.Encrypt(value)
 
     End Function
 
     Public Function Verify(ByVal strTestLoginName As String, ByVal strTestPassword As String) As Boolean
 
-        If MD5.Verify(strTestPassword, CStr(strPassword)) Then
+        If MD5.Verify(strTestPassword, strPassword) Then
             If strTestLoginName = strLoginName Then
                 Return True
             Else

@@ -15,8 +15,7 @@ Public Class clsDatabase
 
     Function fcnEncrypt(value As String)
         Try
-            Dim encrypted As Object = MD5.Encrypt(value)
-            Return encrypted
+            Return MD5.Encrypt(value)
         Catch ex As Exception
             MessageBox.Show("There was an error while encrypting the password, try again.", "Error")
 
@@ -179,7 +178,7 @@ Public Class clsDatabase
             'No need for a loop or it will record X amount of votes
             With command
                 .CommandText = "CALL StoredProcedureUpdateNewArticleCount(@votes, @articleName)"
-                .Parameters.AddWithValue("@votes", CStr(intVotes))
+                .Parameters.AddWithValue("@votes", intVotes)
                 .Parameters.AddWithValue("@articleName", strArticleName)
                 .Connection = connection
             End With
@@ -204,7 +203,7 @@ Public Class clsDatabase
             'No need for a loop or it will record X amount of votes
             With command
                 .CommandText = "CALL StoredProcedureUpdateTopArticleCount(@votes, @articleName)"
-                .Parameters.AddWithValue("@votes", CStr(intVotes))
+                .Parameters.AddWithValue("@votes", intVotes)
                 .Parameters.AddWithValue("@articleName", strArticleName)
                 .Connection = connection
             End With
